@@ -1,0 +1,765 @@
+Imports System.Globalization
+Imports System.Threading
+Imports System.Threading.Thread
+Imports System.Resources
+Imports Controlli.DGV_utils
+Imports System.ComponentModel
+Imports System.Math
+Imports Controlli
+Imports System.IO.Path
+Imports System.Xml
+Imports System.IO
+
+Partial Public Class Procedura_guidata
+    Inherits System.Windows.Forms.Form
+
+    Private mCom As New clsSeriale, mRtu As New clsModbus
+    ''' <summary>
+    ''' Opens the port fresh at 38400 8N2, slave 1, and writes every settings block in order. The
+    ''' first block with an empty reply closes the port, shows an error when sh is True and returns
+    ''' False. Blocks already written stay written on the module.
+    ''' </summary>
+    Public Function sendModbus(ByRef pBar1 As ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
+        Try
+            If mCom.Serial_isOpen = True Then
+                mCom.Serial_Close()
+            End If
+            mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
+            Me.mRtu.Modbus_setSerial(Me.mCom)
+            mRtu.nRetry = 3
+            mRtu.Address = 1
+            mRtu.Timeout = 1000
+            Dim risp() As Integer = {}, buff() As Byte = {}
+            Me.pBar1.Value = 10
+            ReDim risp(6)
+            If Me.cmbDHCP.SelectedIndex <> 0 Then
+                risp(0) = 1
+            Else
+                risp(0) = 0
+            End If
+
+            ' Each register packs two octets, high byte first; 192.168 becomes 192 * 256 + 168 =
+            ' 49320. receiveModbus splits them back with \ 256 and Mod 256.
+            risp(1) = Me.numIP1.Value * 256 + Me.numIP2.Value
+            risp(2) = Me.numIP3.Value * 256 + Me.numIP4.Value
+            risp(3) = Me.numMASK1.Value * 256 + Me.numMASK2.Value
+            risp(4) = Me.numMASK3.Value * 256 + Me.numMASK4.Value
+            risp(5) = Me.numGAT1.Value * 256 + Me.numGAT2.Value
+            risp(6) = Me.numGAT3.Value * 256 + Me.numGAT4.Value
+
+            If Me.mRtu.Write_Multiple_Register(122, 7, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            pBar1.Value = 20
+            ReDim risp(2)
+            risp(0) = Me.numTCPport1.Value
+            risp(1) = Me.numTCPtmo1.Value
+            ' The address goes into the high byte and the low byte stays 0. The read side takes
+            ' only risp(2) \ 256.
+            risp(2) = Me.numTCPaddr1.Value * 256
+            If Me.mRtu.Write_Multiple_Register(129, 3, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            ReDim risp(8)
+            risp(0) = Me.numTCPport2.Value
+            ' All four TCP channels are written with the timeout from numTCPtmo1. On read, only
+            ' register 130 updates that control.
+            risp(1) = Me.numTCPtmo1.Value
+            risp(2) = Me.numTCPaddr2.Value * 256
+            risp(3) = Me.numTCPport3.Value
+            risp(4) = Me.numTCPtmo1.Value
+            risp(5) = Me.numTCPaddr3.Value * 256
+            risp(6) = Me.numTCPport4.Value
+            risp(7) = Me.numTCPtmo1.Value
+            risp(8) = Me.numTCPaddr4.Value * 256
+            If Me.mRtu.Write_Multiple_Register(900, 9, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            pBar1.Value = 30
+            ReDim risp(6)
+            ' The register carries the baudTable entry, not the combo index. findBaud maps it
+            ' back, so the combo item order must match baudTable.
+            risp(0) = Me.baudTable(Me.cmb485baud1.SelectedIndex)
+            ' Parity index in the high byte, stop-bits index in the low byte; indexes 1 and 2 give
+            ' 258.
+            risp(1) = Me.cmb485parity1.SelectedIndex * 256 + Me.cmb485stopBits1.SelectedIndex
+            risp(2) = Me.num485tmo1.Value
+            risp(3) = Me.baudTable(Me.cmb485baud2.SelectedIndex)
+            risp(4) = Me.cmb485parity2.SelectedIndex * 256 + Me.cmb485stopBits2.SelectedIndex
+            risp(5) = Me.num485tmo2.Value
+            risp(6) = Me.num485addr1.Value * 256 + Me.num485addr2.Value
+            If Me.mRtu.Write_Multiple_Register(132, 7, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            pBar1.Value = 50
+            ReDim risp(12)
+            risp(0) = Me.numAnaTc.Value
+            risp(1) = Me.numAna1Filter.Value
+            risp(2) = Me.cmbAna1Tipo.SelectedIndex
+            risp(3) = Me.numAna1scalaInizio.Value
+            risp(4) = Me.numAna1scalaFine.Value
+            ' The engineering scale passes through Int32_To_UnsignedShort to fit one register. The
+            ' read side converts back with getint, so both must stay paired.
+            risp(5) = Int32_To_UnsignedShort(Me.numAna1scalaEngInizio.Value)
+            risp(6) = Int32_To_UnsignedShort(Me.numAna1scalaEngFine.Value)
+
+            risp(7) = Me.numAna2Filter.Value
+            risp(8) = Me.cmbAna2Tipo.SelectedIndex
+            risp(9) = Me.numAna2scalaInizio.Value
+            risp(10) = Me.numAna2scalaFine.Value
+            risp(11) = Int32_To_UnsignedShort(Me.numAna2scalaEngInizio.Value)
+            risp(12) = Int32_To_UnsignedShort(Me.numAna2scalaEngFine.Value)
+            If Me.mRtu.Write_Multiple_Register(100, 13, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            pBar1.Value = 60
+            ReDim risp(4)
+            risp(0) = Me.numDig1filter.Value
+            risp(1) = Me.numDig2filter.Value
+            risp(2) = Me.numDig3filter.Value
+            risp(3) = Me.numDig4filter.Value
+            risp(4) = Me.cmbDigTipo.SelectedIndex
+            If Me.mRtu.Write_Multiple_Register(113, 5, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            pBar1.Value = 80
+            ReDim risp(3)
+            risp(0) = Me.cmbOutFail.SelectedIndex
+            risp(1) = Me.numOutFail.Value
+            risp(2) = Me.cmbOut1Fail.SelectedIndex
+            risp(3) = Me.cmbOut2Fail.SelectedIndex
+            If Me.mRtu.Write_Multiple_Register(118, 4, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            ReDim risp(8)
+            risp(0) = Me.numWebSrvPort.Value
+            If Me.mRtu.Write_Multiple_Register(950, 1, risp).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            ' This block is sent only when chkMAC is checked.
+            If Me.chkMAC.Checked Then
+                ' The password is taken as UTF-8 bytes and padded with zeros to 6. Only the first
+                ' 6 bytes are sent, so a longer or multi-byte password is cut; "abc" gives 24930,
+                ' 25344, 0.
+                buff = System.Text.Encoding.UTF8.GetBytes(Me.txtMACpsw.Text)
+                If buff.Length < 6 Then ReDim Preserve buff(5)
+                ReDim risp(6)
+
+                risp(0) = 2
+                risp(1) = buff(0) * 256 + buff(1)
+                risp(2) = buff(2) * 256 + buff(3)
+                risp(3) = buff(4) * 256 + buff(5)
+                risp(4) = Me.numMAC1.Value * 256 + Me.numMAC2.Value
+                risp(5) = Me.numMAC3.Value * 256 + Me.numMAC4.Value
+                risp(6) = Me.numMAC5.Value * 256 + Me.numMAC6.Value
+                If Me.mRtu.Write_Multiple_Register(1000, 7, risp).Length = 0 Then
+                    sendModbusError(Nothing, sh)
+                    Return False
+                End If
+            End If
+            ' These two writes run after all settings blocks and whether or not the MAC block was
+            ' sent; 1 is written before 5.
+            If Me.mRtu.Write_Single_Register(1000, 1).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            If Me.mRtu.Write_Single_Register(1000, 5).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
+            ' A failure while closing is ignored so that a completed send is still reported as
+            ' successful.
+            Try
+                mCom.Serial_Close()
+            Catch ex As Exception
+
+            End Try
+            pBar1.Value = 100
+            If sh = True Then
+                Me.visualizzaMsg(My.Resources.SendOk)
+            End If
+            Return True
+        Catch ex As Exception
+            sendModbusError(ex, sh)
+            Return False
+        End Try
+    End Function
+
+
+    Public Function sendModbusToBL(Optional ByVal sh As Boolean = True) As Boolean
+
+    End Function
+
+    ''' <summary>
+    ''' Word order: reply(ind) holds the high two bytes of the IEEE single and reply(ind + 1) the
+    ''' low two. This is the layout setFloat writes. An empty reply returns 0, but a reply shorter
+    ''' than ind + 2 throws.
+    ''' </summary>
+    Private Function getFloatSwp(ByRef reply() As Integer, ByVal ind As Integer) As Single
+        Dim b(3) As Byte
+        If reply.Length <> 0 Then
+            b(1) = reply(ind + 1) \ 256
+            b(0) = reply(ind + 1) Mod 256
+            b(3) = reply(ind + 0) \ 256
+            b(2) = reply(ind + 0) Mod 256
+            Return BitConverter.ToSingle(b, 0)
+        Else
+            Return 0
+        End If
+
+    End Function
+    ''' <summary>
+    ''' Opposite word order to getFloatSwp: reply(ind) holds the low two bytes. Each register must
+    ''' be within 0..65535, or the byte assignments throw.
+    ''' </summary>
+    Private Function getFloat(ByRef reply() As Integer, ByVal ind As Integer) As Single
+        Dim b(3) As Byte
+        If reply.Length <> 0 Then
+            b(3) = reply(ind + 1) \ 256
+            b(2) = reply(ind + 1) Mod 256
+            b(1) = reply(ind + 0) \ 256
+            b(0) = reply(ind + 0) Mod 256
+            Return BitConverter.ToSingle(b, 0)
+        Else
+            Return 0
+        End If
+    End Function
+    ''' <summary>
+    ''' Writes the high word to reply(ind) and the low word to reply(ind + 1), so its output is read
+    ''' back correctly only by getFloatSwp.
+    ''' </summary>
+    Private Sub setFloat(ByRef reply() As Integer, ByVal ind As Integer, ByVal s As Single)
+        Dim b() As Byte = BitConverter.GetBytes(s)
+        reply(ind + 1) = b(1) * 256 + b(0)
+        reply(ind + 0) = b(3) * 256 + b(2)
+    End Sub
+    ''' <summary>
+    ''' ex may be Nothing when the failure is an empty Modbus reply rather than an exception. Close
+    ''' errors are swallowed so the message is still shown.
+    ''' </summary>
+    Private Sub sendModbusError(ByRef ex As System.Exception, ByVal sh As Boolean)
+        Try
+            If mCom.Serial_isOpen = True Then mCom.Serial_Close()
+        Catch ex1 As Exception
+
+        End Try
+        If sh = True Then
+            Me.visualizzaMsgErrore(My.Resources.SendErr, ex)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Both load buttons and enablePortCheck are disabled for the whole read. receiveModbus catches
+    ''' its own exceptions, so they are always restored.
+    ''' </summary>
+    Private Sub btnLoadStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadStrum.Click
+        Me.btnLoadFile.Enabled = False
+        Me.btnLoadStrum.Enabled = False
+        Me.pBar2.Value = 0
+        Me.pBar2.Visible = True
+        enablePortCheck = False
+        If receiveModbus() = True Then
+            stato = statoLetto
+            nuovaTab()
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = False
+        Else
+            stato = statoNonLetto
+            txtStato.Text = My.Resources.StNonConnesso
+            nuovaTab()
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = False
+        End If
+        enablePortCheck = True
+        Me.btnLoadFile.Enabled = True
+        Me.btnLoadStrum.Enabled = True
+        Me.pBar2.Value = 0
+        Me.pBar2.Visible = False
+    End Sub
+    ''' <summary>
+    ''' reply(ind) is the high word and reply(ind + 1) the low word; {1, 2} gives 65538. The 65536L
+    ''' factor makes the product a Long, so Integer arithmetic cannot overflow.
+    ''' </summary>
+    Private Function getUnsignedLong(ByRef reply() As Integer, ByVal ind As Integer) As UInt64
+        getUnsignedLong = reply(ind) * 65536L + reply(ind + 1)
+    End Function
+    ''' <summary>
+    ''' Reads the same register blocks as sendModbus and loads them into the controls. It stops at
+    ''' the first empty reply, leaving the controls already filled changed. A register value outside
+    ''' a NumericUpDown range throws and is reported as a read error through the Catch.
+    ''' </summary>
+    Private Function receiveModbus() As Boolean
+        Try
+            If mCom.Serial_isOpen = True Then
+                mCom.Serial_Close()
+            End If
+
+            mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
+            Me.mRtu.Modbus_setSerial(Me.mCom)
+            mRtu.nRetry = 3
+            mRtu.Address = 1
+            mRtu.Timeout = 1000
+            Dim risp() As Integer = {}
+            Me.pBar2.Value = 10
+            risp = mRtu.Read_Holding_Registers(122, 7)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            ' Any non-zero value selects index 1, not only the value 1.
+            If risp(0) <> 0 Then
+                Me.cmbDHCP.SelectedIndex = 1
+            Else
+                Me.cmbDHCP.SelectedIndex = 0
+            End If
+            Me.numIP1.Value = risp(1) \ 256
+            Me.numIP2.Value = risp(1) Mod 256
+            Me.numIP3.Value = risp(2) \ 256
+            Me.numIP4.Value = risp(2) Mod 256
+            Me.numMASK1.Value = risp(3) \ 256
+            Me.numMASK2.Value = risp(3) Mod 256
+            Me.numMASK3.Value = risp(4) \ 256
+            Me.numMASK4.Value = risp(4) Mod 256
+            Me.numGAT1.Value = risp(5) \ 256
+            Me.numGAT2.Value = risp(5) Mod 256
+            Me.numGAT3.Value = risp(6) \ 256
+            Me.numGAT4.Value = risp(6) Mod 256
+
+
+            Me.pBar2.Value = 40
+            risp = mRtu.Read_Holding_Registers(129, 3)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            Me.numTCPport1.Value = risp(0)
+            Me.numTCPtmo1.Value = risp(1)
+            Me.numTCPaddr1.Value = risp(2) \ 256
+            ' The timeouts at risp(1), risp(4) and risp(7) are read but not shown.
+            risp = mRtu.Read_Holding_Registers(900, 9)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            Me.numTCPport2.Value = risp(0)
+            Me.numTCPaddr2.Value = risp(2) \ 256
+            Me.numTCPport3.Value = risp(3)
+            Me.numTCPaddr3.Value = risp(5) \ 256
+            Me.numTCPport4.Value = risp(6)
+            Me.numTCPaddr4.Value = risp(8) \ 256
+
+            Me.pBar2.Value = 60
+            risp = mRtu.Read_Holding_Registers(132, 7)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            Me.cmb485baud1.SelectedIndex = findBaud(risp(0))
+            Me.cmb485parity1.SelectedIndex = risp(1) \ 256
+            Me.cmb485stopBits1.SelectedIndex = risp(1) Mod 256
+            Me.num485tmo1.Value = risp(2)
+            Me.cmb485baud2.SelectedIndex = findBaud(risp(3))
+            Me.cmb485parity2.SelectedIndex = risp(4) \ 256
+            Me.cmb485stopBits2.SelectedIndex = risp(4) Mod 256
+            Me.num485tmo2.Value = risp(5)
+            Me.num485addr1.Value = risp(6) \ 256
+            Me.num485addr2.Value = risp(6) Mod 256
+
+
+            Me.pBar2.Value = 70
+            risp = mRtu.Read_Holding_Registers(100, 13)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+
+            Me.numAnaTc.Value = risp(0)
+            Me.numAna1Filter.Value = risp(1)
+            If risp(2) <> 0 Then
+                Me.cmbAna1Tipo.SelectedIndex = 1
+            Else
+                Me.cmbAna1Tipo.SelectedIndex = 0
+            End If
+            'aggiornamento scale
+            Me.numAna1scalaInizio.Value = risp(3)
+            Me.numAna1scalaFine.Value = risp(4)
+            Me.numAna1scalaEngInizio.Value = getint(risp(5))
+            Me.numAna1scalaEngFine.Value = getint(risp(6))
+
+            Me.numAna2Filter.Value = risp(7)
+            If risp(8) <> 0 Then
+                Me.cmbAna2Tipo.SelectedIndex = 1
+            Else
+                Me.cmbAna2Tipo.SelectedIndex = 0
+            End If
+            Me.numAna2scalaInizio.Value = risp(9)
+            Me.numAna2scalaFine.Value = risp(10)
+            Me.numAna2scalaEngInizio.Value = getint(risp(11))
+            Me.numAna2scalaEngFine.Value = getint(risp(12))
+
+            Me.pBar2.Value = 80
+            risp = mRtu.Read_Holding_Registers(113, 5)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            Me.numDig1filter.Value = risp(0)
+            Me.numDig2filter.Value = risp(1)
+            Me.numDig3filter.Value = risp(2)
+            Me.numDig4filter.Value = risp(3)
+            If risp(4) <> 0 Then
+                Me.cmbDigTipo.SelectedIndex = 1
+            Else
+                Me.cmbDigTipo.SelectedIndex = 0
+            End If
+            Me.pBar2.Value = 80
+            risp = mRtu.Read_Holding_Registers(118, 4)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            If risp(0) <> 0 Then
+                Me.cmbOutFail.SelectedIndex = 1
+            Else
+                Me.cmbOutFail.SelectedIndex = 0
+            End If
+
+            Me.numOutFail.Value = risp(1)
+            If risp(2) <> 0 Then
+                Me.cmbOut1Fail.SelectedIndex = 1
+            Else
+                Me.cmbOut1Fail.SelectedIndex = 0
+            End If
+            If risp(3) <> 0 Then
+                Me.cmbOut2Fail.SelectedIndex = 1
+            Else
+                Me.cmbOut2Fail.SelectedIndex = 0
+            End If
+            risp = mRtu.Read_Holding_Registers(950, 1)
+            If risp.Length = 0 Then
+                rcvModbusError(Nothing)
+                Return False
+            End If
+            Me.numWebSrvPort.Value = risp(0)
+
+            Me.pBar2.Value = 100
+            mCom.Serial_Close()
+            ' Unlike sendModbus, the read always shows its result message.
+            Me.visualizzaMsg(My.Resources.ReadOk)
+            Return True
+        Catch ex As Exception
+            rcvModbusError(ex)
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Returns the first matching index. An unknown value falls back silently to index 0.
+    ''' </summary>
+    Private Function findBaud(ByVal v As Integer) As Integer
+        For i As Integer = 0 To Me.baudTable.Length - 1
+            If v = Me.baudTable(i) Then
+                Return i
+            End If
+        Next
+        Return 0
+    End Function
+    ''' <summary>
+    ''' Always shows the message; there is no quiet mode as in sendModbusError.
+    ''' </summary>
+    Private Sub rcvModbusError(ByVal ex As System.Exception)
+        Try
+            If mCom.Serial_isOpen = True Then mCom.Serial_Close()
+        Catch ex1 As Exception
+
+        End Try
+        visualizzaMsgErrore(My.Resources.ReadErr, ex)
+    End Sub
+
+    ''' <summary>
+    ''' The result of sendModbus is ignored. With sh at its default True, it shows its own success
+    ''' or error message.
+    ''' </summary>
+    Private Sub btnSendStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendStrum.Click
+        Me.btnChangeCfg.Enabled = False
+        Me.btnSendStrum.Enabled = False
+        Me.pBar3.Value = 0
+        Me.pBar3.Visible = True
+        sendModbus(pBar3)
+        Me.btnChangeCfg.Enabled = True
+        Me.btnSendStrum.Enabled = True
+        Me.pBar3.Value = 0
+        Me.pBar3.Visible = False
+        nuovaTab()
+    End Sub
+
+
+    ''' <summary>
+    ''' moduloTipo decides which state follows; only moduloZ4DI2AI2DO goes to statoSuzReset.
+    ''' </summary>
+    Private Sub btnChangeCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeCfg.Click
+        If moduloTipo = moduloZ4DI2AI2DO Then
+            stato = statoSuzReset
+        Else
+            stato = statoSuzGen
+        End If
+        initMac()
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Closing is cancelled unless the user confirms.
+    ''' </summary>
+    Private Sub Procedura_guidata_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If Me.visualizzaConfermaMsg(My.Resources.FinePrg) = False Then
+            e.Cancel = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The culture is set before InitializeComponent so the form's localized resources load in the
+    ''' chosen language. An INI read failure or unknown culture name falls back to "en".
+    ''' </summary>
+    Public Sub New()
+        inifile = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+        inifile = Path.Combine(inifile, "Dratefen")
+        inifile = Path.Combine(inifile, "Easy_ZE")
+        inifile = Path.Combine(inifile, "Easy_ZE.ini")
+        Try
+            cult = INI_LEGGI(inifile, sezGenerale, keyLang, "en")
+            Thread.CurrentThread.CurrentCulture = CultureInfo.CreateSpecificCulture(cult)
+            Thread.CurrentThread.CurrentUICulture = CultureInfo.CreateSpecificCulture(cult)
+        Catch ex As Exception
+            cult = "en"
+            Thread.CurrentThread.CurrentCulture = CultureInfo.CreateSpecificCulture(cult)
+            Thread.CurrentThread.CurrentUICulture = CultureInfo.CreateSpecificCulture(cult)
+        End Try
+        InitializeComponent()
+        ' Double buffering with UserPaint and AllPaintingInWmPaint reduces flicker on redraw.
+        Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.EnableNotifyMessage Or ControlStyles.OptimizedDoubleBuffer, True)
+        Me.UpdateStyles()
+    End Sub
+
+    ''' <summary>
+    ''' The state codes are not consecutive in flow order (statoLetto is 9), so compare them by
+    ''' name, not by range.
+    ''' </summary>
+    Public tabs(-1) As TabPage, stato As Integer = 0
+    Const statoInizio As Integer = 0
+    Const statoNonLetto As Integer = 1
+    Const statoLetto As Integer = 9
+    Const statoSuzGen As Integer = 3
+    Const statoSuzReset As Integer = 5
+    Const statoSuzFine As Integer = 6
+    Const statoRicComAut As Integer = 7
+    Const statoPidAuto As Integer = 8
+
+
+#Region "chiave INI file"
+
+    Private sezMain As String = "CONFIGURATION"
+    'ip addr
+    Private KeyDHCP As String = "DHCP"
+    Private KeyIP1 As String = "IP ADDR 1"
+    Private KeyIP2 As String = "IP ADDR 2"
+    Private KeyIP3 As String = "IP ADDR 3"
+    Private KeyIP4 As String = "IP ADDR 4"
+    'ip mask
+    Private KeyMASK1 As String = "IP MASK 1"
+    Private KeyMASK2 As String = "IP MASK 2"
+    Private KeyMASK3 As String = "IP MASK 3"
+    Private KeyMASK4 As String = "IP MASK 4"
+    'ip gateway
+    Private KeyGAT1 As String = "IP GATEWAY 1"
+    Private KeyGAT2 As String = "IP GATEWAY 2"
+    Private KeyGAT3 As String = "IP GATEWAY 3"
+    Private KeyGAT4 As String = "IP GATEWAY 4"
+
+    'ethernet
+    Private KeyTCP1port As String = "TCP1 PORT"
+    Private KeyTCP2port As String = "TCP2 PORT"
+    Private KeyTCP3port As String = "TCP3 PORT"
+    Private KeyTCP4port As String = "TCP4 PORT"
+    Private KeyTCP5port As String = "TCP5 PORT"
+    Private KeyTCP6port As String = "TCP6 PORT"
+    Private KeyTCP7port As String = "TCP7 PORT"
+    Private KeyTCP8port As String = "TCP8 PORT"
+    Private KeyTCP1tmo As String = "TCP1 TMO"
+    Private KeyTCP1addr As String = "TCP1 ADDR"
+    Private KeyTCP2addr As String = "TCP2 ADDR"
+    Private KeyTCP3addr As String = "TCP3 ADDR"
+    Private KeyTCP4addr As String = "TCP4 ADDR"
+    Private KeyTCP5addr As String = "TCP5 ADDR"
+    Private KeyTCP6addr As String = "TCP6 ADDR"
+    Private KeyTCP7addr As String = "TCP7 ADDR"
+    Private KeyTCP8addr As String = "TCP8 ADDR"
+
+    Private KeyTCP1mode As String = "TCP1 MODE"
+
+    'ethernet mac
+    Const KeyMAC1 As String = "MAC address 1"
+    Const KeyMAC2 As String = "MAC address 2"
+    Const KeyMAC3 As String = "MAC address 3"
+    Const KeyMAC4 As String = "MAC address 4"
+    Const KeyMAC5 As String = "MAC address 5"
+    Const KeyMAC6 As String = "MAC address 6"
+    'comunicazione
+    Private Key4851baud As String = "RS485-1 BAUD"
+    Private Key4851parity As String = "RS485-1 PARITY"
+    Private Key4851stopBits As String = "RS485-1 STOP BITS"
+    Private Key4851tmo As String = "RS485-1 TMO"
+    Private Key4851addr As String = "RS485-1 ADDR"
+    Private Key4852baud As String = "RS485-2 BAUD"
+    Private Key4852parity As String = "RS485-2 PARITY"
+    Private Key4852stopBits As String = "RS485-2 STOP BITS"
+    Private Key4852tmo As String = "RS485-2 TMO"
+    Private Key4852addr As String = "RS485-2 ADDR"
+    'analogici
+
+    Private KeyAnaTc As String = "ANALOG SAMPLE TIME"
+    'analogico 1
+    Private KeyAna1Tipo As String = "ANALOG1 TYPE"
+    Private KeyAna1scalaInizio As String = "ANALOG1 SCALE BEGIN"
+    Private KeyAna1scalaFine As String = "ANALOG1 SCALE END"
+    Private KeyAna1scalaEngInizio As String = "ANALOG1 SCALE ENG BEGIN"
+    Private KeyAna1scalaEngFine As String = "ANALOG1 SCALE ENG END"
+    Private KeyAna1filter As String = "ANALOG1 FILTER"
+    'analogico 2
+    Private KeyAna2Tipo As String = "ANALOG2 TYPE"
+    Private KeyAna2scalaInizio As String = "ANALOG2 SCALE BEGIN"
+    Private KeyAna2scalaFine As String = "ANALOG2 SCALE END"
+    Private KeyAna2scalaEngInizio As String = "ANALOG2 SCALE ENG BEGIN"
+    Private KeyAna2scalaEngFine As String = "ANALOG2 SCALE ENG END"
+    Private KeyAna2filter As String = "ANALOG2 FILTER"
+    'digitali
+    Private KeyDigTipo As String = "DIGITAL INPUT TYPE"
+    Private KeyDig1filter As String = "DIGITAL INPUT1 FILTER"
+    Private KeyDig2filter As String = "DIGITAL INPUT2 FILTER"
+    Private KeyDig3filter As String = "DIGITAL INPUT3 FILTER"
+    Private KeyDig4filter As String = "DIGITAL INPUT4 FILTER"
+    Private KeyOutFail As String = "DIGITAL OUTPUT FAIL"
+    Private KeyOutFailTmo As String = "DIGITAL OUTPUT TIMEOUT FAIL"
+    Private KeyOut1Fail As String = "DIGITAL OUTPUT1 FAIL STATE"
+    Private KeyOut2Fail As String = "DIGITAL OUTPUT2 FAIL STATE"
+    'web server
+    Private KeyWebSrvPort As String = "WEBSRV PORT"
+#End Region
+    Private wkdir As String = ""
+
+    Private offline As Boolean = False
+
+#Region "Menu Tools"
+
+#End Region
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        wkdir = INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
+
+        Dim f As New FolderBrowserDialog
+        f.Description = My.Resources.WorkDir
+        f.SelectedPath = wkdir
+        ' The working folder is saved to the INI only when the dialog ends with OK.
+        If f.ShowDialog = Windows.Forms.DialogResult.OK Then
+            wkdir = f.SelectedPath
+            INI_SCRIVI(inifile, sezGenerale, keyWkDir, wkdir)
+        End If
+
+    End Sub
+
+    Private Sub btnStopRicAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopRicAut.Click
+        Me.TimerRA.Stop()
+        stato = statoNonLetto
+        txtStato.Text = My.Resources.StNonConnesso
+        nuovaTab()
+        btnIndietro.Enabled = True
+        btnAvanti.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' The position in this table is the index of cmb485baud1 and cmb485baud2.
+    ''' </summary>
+    Private baudTable() As Integer = {120, 240, 480, 960, 1920, 3840, 5760, 11520}
+    Private cmbFunzEnabled As Boolean = True
+    Private enablePortCheck As Boolean = True
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+        showHelp()
+    End Sub
+    ''' <summary>
+    ''' Both timers are stopped before the state is reset, so no tick can move the wizard after it
+    ''' returns to state 0.
+    ''' </summary>
+    Private Sub ButtonHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+        Me.TimerRA.Stop()
+        Me.TimerTest.Stop()
+
+        stato = 0
+        txtStato.Text = My.Resources.StNonConnesso
+        btnAvanti.Enabled = False
+        btnIndietro.Enabled = False
+        nuovaTab()
+    End Sub
+
+    ''' <summary>
+    ''' Reads characters 1, 2 and 3 as single-digit major, minor and build, skips character 0 and
+    ''' sets revision 0, so "v123" gives 1.2.3.0. A string shorter than 4 characters, or a non-digit
+    ''' in those places, throws.
+    ''' </summary>
+    Private Function convertVersionDratefen(ByVal s As String) As Version
+        Return New Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
+    End Function
+
+    Private Sub checkVersione()
+        Dim ret As Version = Nothing, uri As String = ""
+        Try
+            Dim pth As String = INI_LEGGI(Me.inifile, sezGenerale, keyUpdate, "")
+            Dim xmlTR As XmlTextReader = New XmlTextReader(pth)
+            ' A feed containing a DTD raises XmlException, which ends up in the error message of
+            ' the Catch below.
+            xmlTR.DtdProcessing = DtdProcessing.Prohibit
+            xmlTR.MoveToContent()
+            Dim n As String = ""
+            If xmlTR.NodeType = XmlNodeType.Element And xmlTR.Name = INI_LEGGI(inifile, sezGenerale, keyUpdateName, "") Then
+                Do While xmlTR.Read()
+                    If xmlTR.NodeType = XmlNodeType.Element Then
+                        ' Text is attributed to the most recent start element. If "version" or
+                        ' "url" appears twice, the last one wins.
+                        n = xmlTR.Name
+                    ElseIf xmlTR.NodeType = XmlNodeType.Text And xmlTR.HasValue Then
+                        If n = "version" Then
+                            ret = convertVersionDratefen(xmlTR.Value)
+                        ElseIf n = "url" Then
+                            uri = xmlTR.Value
+                        End If
+                    End If
+                Loop
+            End If
+            xmlTR.Close()
+            ' When the feed root name does not match, or no version element exists, ret stays
+            ' Nothing. Version.CompareTo(Nothing) returns 1, so that case reports the version as
+            ' up to date.
+            If (Reflection.Assembly.GetExecutingAssembly.GetName.Version.CompareTo(ret) < 0) Then
+                If Me.visualizzaConfermaMsg(My.Resources.nuovaVersione) Then
+                    ' An empty url makes Process.Start throw, which is reported by the Catch
+                    ' below.
+                    System.Diagnostics.Process.Start(uri)
+                End If
+            Else
+                Me.visualizzaMsg(My.Resources.versioneAggiornata)
+            End If
+        Catch ex As Exception
+            visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        End Try
+    End Sub
+End Class
