@@ -21,7 +21,6 @@ Partial Public Class Procedura_guidata
     ''' assigned.
     ''' </summary>
     Public inifile As String
-    Dim stato As Integer
     Dim ricautComs() As String
     ''' <summary>
     ''' This starts at 0, which is the first index of ricautComs once that array exists.
@@ -71,5 +70,34 @@ Partial Public Class Procedura_guidata
     Friend WithEvents PictureBox30 As PictureBox
     Friend WithEvents PictureBox31 As PictureBox
     Friend WithEvents PictureBox32 As PictureBox
+
+    Const moduloZE4DI2AI2DO As Integer = 0
+    Const moduloZE2AI As Integer = 1
+    Const moduloZ4DI2AI2DO As Integer = 2
+
+    Private Sub visualizzaMsg(ByVal s As String)
+        MessageBox.Show(Me, s, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' ex may be Nothing; otherwise its message follows the text on a new line.
+    ''' </summary>
+    Private Sub visualizzaMsgErrore(ByVal s As String, ByVal ex As Exception)
+        If ex IsNot Nothing Then s &= vbCrLf & ex.Message
+        MessageBox.Show(Me, s, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+    Private Function visualizzaConfermaMsg(ByVal s As String) As Boolean
+        Return MessageBox.Show(Me, s, Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes
+    End Function
+
+    Private Sub nuovaTab()
+    End Sub
+
+    Private Sub showHelp()
+    End Sub
+
+    Private Sub initMac()
+    End Sub
 
 End Class
