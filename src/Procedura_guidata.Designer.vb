@@ -803,7 +803,7 @@ Partial Class Procedura_guidata
         '
         'InformazioniToolStripMenuItem1
         '
-        Me.InformazioniToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1})
+        Me.InformazioniToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1, Me.ControllaAggiornamentoToolStripMenuItem})
         Me.InformazioniToolStripMenuItem1.Name = "InformazioniToolStripMenuItem1"
         resources.ApplyResources(Me.InformazioniToolStripMenuItem1, "InformazioniToolStripMenuItem1")
         '
@@ -830,7 +830,7 @@ Partial Class Procedura_guidata
         '
         'InformazioniToolStripMenuItem
         '
-        Me.InformazioniToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem, Me.ControllaAggiornamentoToolStripMenuItem})
+        Me.InformazioniToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem})
         Me.InformazioniToolStripMenuItem.Name = "InformazioniToolStripMenuItem"
         resources.ApplyResources(Me.InformazioniToolStripMenuItem, "InformazioniToolStripMenuItem")
         '
