@@ -687,6 +687,55 @@ Partial Public Class Procedura_guidata
         btnAvanti.Enabled = False
     End Sub
 
+    Private Sub btnRicercaAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicercaAut.Click
+        ricautComs = mCom.Get_Serial
+        ricautIndCom = 0
+        pBarRicercaAut.Maximum = ricautComs.Length + 1
+        pBarRicercaAut.Value = 0
+        stato = statoRicComAut
+        nuovaTab()
+        Me.TimerRA.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Tries one port a tick: the first that answers registers 0-1 (module code, firmware version) is
+    ''' the module's.
+    ''' </summary>
+    Private Sub TimerRA_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerRA.Tick
+        Me.TimerRA.Stop()
+        If ricautIndCom >= ricautComs.Length Then
+            visualizzaMsg(My.Resources.NessunModulo)
+            btnStopRicAut_Click(sender, e)
+            Return
+        End If
+        pBarRicercaAut.Value = ricautIndCom + 1
+        Dim risp() As Integer = {}
+        Try
+            mCom.Serial_Open(ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
+            Me.mRtu.Modbus_setSerial(Me.mCom)
+            mRtu.nRetry = 1
+            mRtu.Address = 1
+            mRtu.Timeout = 300
+            risp = mRtu.Read_Holding_Registers(0, 2)
+            mCom.Serial_Close()
+        Catch ex As Exception
+        End Try
+        If risp.Length = 0 Then
+            ricautIndCom += 1
+            Me.TimerRA.Start()
+            Return
+        End If
+        fw = risp(1)
+        txtStato.Text = String.Format(My.Resources.StConnesso, ricautComs(ricautIndCom))
+        If mode = modoTest Then
+            stato = statoTest
+            Me.TimerTest.Start()
+        Else
+            stato = statoNuovaModifica
+        End If
+        nuovaTab()
+    End Sub
+
     ''' <summary>
     ''' The position in this table is the index of cmb485baud1 and cmb485baud2.
     ''' </summary>

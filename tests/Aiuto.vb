@@ -98,3 +98,26 @@ Module Aiuto
         Messaggi.Clear()
     End Sub
 End Module
+
+''' <summary>
+''' The module stand-in of stubs/, started and stopped through stubs/link.sh.
+''' </summary>
+Module StandIn
+    Private ReadOnly script As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(StandIn).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", "stubs", "link.sh"))
+
+    ''' <summary>Runs link.sh with a command (start, stop, stop-module) and returns what it prints.</summary>
+    Public Function Modulo(ByVal comando As String, Optional ByVal argomento As String = "") As String
+        Dim p As Process = Process.Start(New ProcessStartInfo("bash", """" & script & """ " & comando & " " & argomento) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim uscita As String = p.StandardOutput.ReadToEnd.Trim
+        p.WaitForExit()
+        Return uscita
+    End Function
+
+    ''' <summary>Start page, configuration or test, first module, automatic search; waits for its end.</summary>
+    Public Sub Connetti(ByVal f As Form, Optional ByVal inizio As String = "btnStartConfigurazione")
+        Premi(f, inizio)
+        Premi(f, "btnSelZE4DI2AI2DO")
+        Premi(f, "btnRicercaAut")
+        Attendi(Function() CInt(Campo(f, "stato")) <> 7, 60)
+    End Sub
+End Module

@@ -221,5 +221,17 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property StConnesso() As String
+            Get
+                Return ResourceManager.GetString("StConnesso", Culture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property NessunModulo() As String
+            Get
+                Return ResourceManager.GetString("NessunModulo", Culture)
+            End Get
+        End Property
+
     End Module
 End Namespace
