@@ -252,7 +252,6 @@ Public Class TcpConfigItemForm
     '//////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub numTCPreg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numTCPreg.ValueChanged
         If Not tcpregDisable Then
-            lblTCPaddrDratefen.Text = String.Format("{0}", 40000 + numTCPreg.Value)
             ' The entry being edited may keep its own start register; only that exact 1-based
             ' value is exempt.
             If Not (indirizzoTCPesclusoAttivo And (indirizzoTCPescluso = numTCPreg.Value)) Then
@@ -265,6 +264,7 @@ Public Class TcpConfigItemForm
                     tcpregDisable = False
                 End If
             End If
+            lblTCPaddrDratefen.Text = String.Format("{0}", 40000 + numTCPreg.Value)
         End If
     End Sub
 
