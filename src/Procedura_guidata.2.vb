@@ -30,7 +30,7 @@ Partial Public Class Procedura_guidata
             mRtu.Address = 1
             mRtu.Timeout = 1000
             Dim risp() As Integer = {}, buff() As Byte = {}
-            Me.pBar1.Value = 10
+            pBar1.Value = 10
             ReDim risp(6)
             If Me.cmbDHCP.SelectedIndex <> 0 Then
                 risp(0) = 1
@@ -499,6 +499,14 @@ Partial Public Class Procedura_guidata
         Me.pBar3.Value = 0
         Me.pBar3.Visible = False
         nuovaTab()
+    End Sub
+
+    ''' <summary>
+    ''' Sends the settings just walked through; sendModbus shows its own success or error message.
+    ''' </summary>
+    Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_InviaCfg.Click
+        Me.pBar1.Value = 0
+        sendModbus(pBar1)
     End Sub
 
 
