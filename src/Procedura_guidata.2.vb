@@ -195,8 +195,124 @@ Partial Public Class Procedura_guidata
 
 
     Public Function sendModbusToBL(Optional ByVal sh As Boolean = True) As Boolean
-
+        Dim errore As Exception = Nothing
+        Try
+            If mCom.Serial_isOpen = True Then
+                mCom.Serial_Close()
+            End If
+            mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
+            Me.mRtu.Modbus_setSerial(Me.mCom)
+            mRtu.nRetry = 3
+            mRtu.Address = 1
+            mRtu.Timeout = 1000
+            ' The port stays open for the blocks TimerDwn sends.
+            If Me.mRtu.Write_Single_Register(1000, 3).Length <> 0 Then Return True
+        Catch ex As Exception
+            errore = ex
+        End Try
+        fineUpdate()
+        If sh = True Then
+            Me.visualizzaMsgErrore(My.Resources.FwErr, errore)
+        End If
+        Return False
     End Function
+
+    ''' <summary>
+    ''' Ends the firmware update: TimerDwn stops and the port closes; close errors are ignored.
+    ''' </summary>
+    Private Sub fineUpdate()
+        Me.TimerDwn.Stop()
+        uploadFirmware = False
+        Try
+            If mCom.Serial_isOpen = True Then mCom.Serial_Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The port is chosen by hand: a module in its boot loader does not answer the search. Code and
+    ''' firmware version stay empty when registers 0-1 do not answer.
+    ''' </summary>
+    Private Sub btnUpdateFirmware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateFirmware.Click
+        Dim f As New frmRicercaMan(Me.Location, New Point(Me.Width, Me.Height))
+        If f.ShowDialog <> Windows.Forms.DialogResult.OK Then Return
+        ricautComs = {f.getCom}
+        ricautIndCom = 0
+        vaiA(statoFirmware)
+        Dim risp() As Integer = {}
+        Try
+            mCom.Serial_Open(ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
+            Me.mRtu.Modbus_setSerial(Me.mCom)
+            mRtu.nRetry = 1
+            mRtu.Address = 1
+            mRtu.Timeout = 300
+            risp = mRtu.Read_Holding_Registers(0, 2)
+            mCom.Serial_Close()
+        Catch ex As Exception
+        End Try
+        txtFwCode.Text = If(risp.Length <> 0, risp(0).ToString, "")
+        txtFWVersion.Text = If(risp.Length <> 0, risp(1).ToString, "")
+    End Sub
+
+    Private Sub btnSelectFWUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectFWUpdate.Click
+        Dim f As New OpenFileDialog
+        If f.ShowDialog = Windows.Forms.DialogResult.OK Then
+            firmwareUpdate = File.ReadAllBytes(f.FileName)
+            firmwareUpdateIndex = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The boot loader starts a new image on command 3, so the update always begins at byte 0.
+    ''' </summary>
+    Private Sub btnSendUpdateFw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendUpdateFw.Click
+        If firmwareUpdate Is Nothing Then
+            visualizzaMsg(My.Resources.FwNessunFile)
+            Return
+        End If
+        If sendModbusToBL() = True Then
+            firmwareUpdateIndex = 0
+            barUpdate.Maximum = firmwareUpdate.Length
+            barUpdate.Value = 0
+            uploadFirmware = True
+            Me.TimerDwn.Start()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' One block a tick at register 2000: up to 32 registers of two bytes, high byte first; an odd
+    ''' last byte gets a 0 as low byte. After the last block, command 5 ends the update.
+    ''' </summary>
+    Private Sub TimerDwn_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerDwn.Tick
+        If firmwareUpdateIndex < firmwareUpdate.Length Then
+            Dim n As Integer = Min(64, firmwareUpdate.Length - firmwareUpdateIndex)
+            Dim risp((n + 1) \ 2 - 1) As Integer
+            For i As Integer = 0 To n - 1
+                risp(i \ 2) += firmwareUpdate(firmwareUpdateIndex + i) * If(i Mod 2 = 0, 256, 1)
+            Next
+            If Me.mRtu.Write_Multiple_Register(2000, risp.Length, risp).Length = 0 Then
+                fineUpdate()
+                Me.visualizzaMsgErrore(My.Resources.FwErr, Nothing)
+                Return
+            End If
+            firmwareUpdateIndex += n
+            barUpdate.Value = firmwareUpdateIndex
+            Return
+        End If
+        Dim ok As Boolean = Me.mRtu.Write_Single_Register(1000, 5).Length <> 0
+        fineUpdate()
+        If ok Then
+            Me.visualizzaMsg(My.Resources.FwOk)
+        Else
+            Me.visualizzaMsgErrore(My.Resources.FwErr, Nothing)
+        End If
+    End Sub
+
+    Private Sub stopUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stopUpdate.Click
+        fineUpdate()
+        Me.visualizzaMsg(My.Resources.FwFermato)
+    End Sub
 
     ''' <summary>
     ''' Word order: reply(ind) holds the high two bytes of the IEEE single and reply(ind + 1) the

@@ -233,5 +233,29 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property FwOk() As String
+            Get
+                Return ResourceManager.GetString("FwOk", Culture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FwErr() As String
+            Get
+                Return ResourceManager.GetString("FwErr", Culture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FwFermato() As String
+            Get
+                Return ResourceManager.GetString("FwFermato", Culture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FwNessunFile() As String
+            Get
+                Return ResourceManager.GetString("FwNessunFile", Culture)
+            End Get
+        End Property
+
     End Module
 End Namespace
