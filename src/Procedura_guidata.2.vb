@@ -655,6 +655,67 @@ Partial Public Class Procedura_guidata
     'web server
     Private KeyWebSrvPort As String = "WEBSRV PORT"
 #End Region
+
+    ''' <summary>
+    ''' The keys of the configuration file and their controls, in the order they are loaded: an
+    ''' analog type comes before its scale, whose maximum it sets. KeyTCP1mode has no control.
+    ''' </summary>
+    Private Function campiCfg() As Dictionary(Of String, Control)
+        Return New Dictionary(Of String, Control) From {
+            {KeyDHCP, cmbDHCP}, {KeyIP1, numIP1}, {KeyIP2, numIP2}, {KeyIP3, numIP3}, {KeyIP4, numIP4},
+            {KeyMASK1, numMASK1}, {KeyMASK2, numMASK2}, {KeyMASK3, numMASK3}, {KeyMASK4, numMASK4},
+            {KeyGAT1, numGAT1}, {KeyGAT2, numGAT2}, {KeyGAT3, numGAT3}, {KeyGAT4, numGAT4},
+            {KeyTCP1port, numTCPport1}, {KeyTCP2port, numTCPport2}, {KeyTCP3port, numTCPport3}, {KeyTCP4port, numTCPport4},
+            {KeyTCP5port, numTCPport5}, {KeyTCP6port, numTCPport6}, {KeyTCP7port, numTCPport7}, {KeyTCP8port, numTCPport8},
+            {KeyTCP1tmo, numTCPtmo1}, {KeyTCP1addr, numTCPaddr1}, {KeyTCP2addr, numTCPaddr2}, {KeyTCP3addr, numTCPaddr3},
+            {KeyTCP4addr, numTCPaddr4}, {KeyTCP5addr, numTCPaddr5}, {KeyTCP6addr, numTCPaddr6}, {KeyTCP7addr, numTCPaddr7},
+            {KeyTCP8addr, numTCPaddr8}, {KeyMAC1, numMAC1}, {KeyMAC2, numMAC2}, {KeyMAC3, numMAC3}, {KeyMAC4, numMAC4},
+            {KeyMAC5, numMAC5}, {KeyMAC6, numMAC6}, {Key4851baud, cmb485baud1}, {Key4851parity, cmb485parity1},
+            {Key4851stopBits, cmb485stopBits1}, {Key4851tmo, num485tmo1}, {Key4851addr, num485addr1},
+            {Key4852baud, cmb485baud2}, {Key4852parity, cmb485parity2}, {Key4852stopBits, cmb485stopBits2},
+            {Key4852tmo, num485tmo2}, {Key4852addr, num485addr2}, {KeyAnaTc, numAnaTc},
+            {KeyAna1Tipo, cmbAna1Tipo}, {KeyAna1scalaInizio, numAna1scalaInizio}, {KeyAna1scalaFine, numAna1scalaFine},
+            {KeyAna1scalaEngInizio, numAna1scalaEngInizio}, {KeyAna1scalaEngFine, numAna1scalaEngFine}, {KeyAna1filter, numAna1Filter},
+            {KeyAna2Tipo, cmbAna2Tipo}, {KeyAna2scalaInizio, numAna2scalaInizio}, {KeyAna2scalaFine, numAna2scalaFine},
+            {KeyAna2scalaEngInizio, numAna2scalaEngInizio}, {KeyAna2scalaEngFine, numAna2scalaEngFine}, {KeyAna2filter, numAna2Filter},
+            {KeyDigTipo, cmbDigTipo}, {KeyDig1filter, numDig1filter}, {KeyDig2filter, numDig2filter}, {KeyDig3filter, numDig3filter},
+            {KeyDig4filter, numDig4filter}, {KeyOutFail, cmbOutFail}, {KeyOutFailTmo, numOutFail}, {KeyOut1Fail, cmbOut1Fail},
+            {KeyOut2Fail, cmbOut2Fail}, {KeyWebSrvPort, numWebSrvPort}}
+    End Function
+
+    ''' <summary>
+    ''' Numeric fields as integers, combo boxes as their SelectedIndex.
+    ''' </summary>
+    Private Function valoreCfg(ByVal c As Object) As Integer
+        Return If(TypeOf c Is ComboBox, c.SelectedIndex, c.Value)
+    End Function
+
+    Private Sub btnSaveCfgFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
+        Dim f As New SaveFileDialog With {.Filter = My.Resources.FiltroIni}
+        If f.ShowDialog <> Windows.Forms.DialogResult.OK Then Return
+        For Each c As KeyValuePair(Of String, Control) In campiCfg()
+            INI_SCRIVI(f.FileName, sezMain, c.Key, valoreCfg(c.Value))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A missing key keeps the control's value. The first value that does not fit its control is
+    ''' reported and ends the load on this page, leaving the controls already filled changed.
+    ''' </summary>
+    Private Sub btnLoadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadFile.Click
+        Dim f As New OpenFileDialog With {.Filter = My.Resources.FiltroIni}
+        If f.ShowDialog <> Windows.Forms.DialogResult.OK Then Return
+        For Each c As KeyValuePair(Of String, Control) In campiCfg()
+            Try
+                Dim v As Integer = INI_LEGGI(f.FileName, sezMain, c.Key, valoreCfg(c.Value))
+                If TypeOf c.Value Is ComboBox Then CType(c.Value, ComboBox).SelectedIndex = v Else CType(c.Value, NumericUpDown).Value = v
+            Catch ex As Exception
+                visualizzaMsgErrore(String.Format(My.Resources.FileCfgErr, c.Key), ex)
+                Return
+            End Try
+        Next
+        stato = statoLetto : nuovaTab()
+    End Sub
     Private wkdir As String = ""
 
     Private offline As Boolean = False

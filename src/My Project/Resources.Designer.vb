@@ -233,5 +233,17 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property FiltroIni() As String
+            Get
+                Return ResourceManager.GetString("FiltroIni", Culture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FileCfgErr() As String
+            Get
+                Return ResourceManager.GetString("FileCfgErr", Culture)
+            End Get
+        End Property
+
     End Module
 End Namespace
