@@ -240,17 +240,7 @@ Partial Public Class Procedura_guidata
         ricautComs = {f.getCom}
         ricautIndCom = 0
         vaiA(statoFirmware)
-        Dim risp() As Integer = {}
-        Try
-            mCom.Serial_Open(ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
-            Me.mRtu.Modbus_setSerial(Me.mCom)
-            mRtu.nRetry = 1
-            mRtu.Address = 1
-            mRtu.Timeout = 300
-            risp = mRtu.Read_Holding_Registers(0, 2)
-            mCom.Serial_Close()
-        Catch ex As Exception
-        End Try
+        Dim risp() As Integer = leggiCodice()
         txtFwCode.Text = If(risp.Length <> 0, risp(0).ToString, "")
         txtFWVersion.Text = If(risp.Length <> 0, risp(1).ToString, "")
     End Sub
@@ -883,17 +873,10 @@ Partial Public Class Procedura_guidata
     End Sub
 
     ''' <summary>
-    ''' Tries one port a tick: the first that answers registers 0-1 (module code, firmware version) is
-    ''' the module's.
+    ''' Module code and firmware version (registers 0-1) on ricautComs(ricautIndCom), one quick try;
+    ''' empty when nothing answers there.
     ''' </summary>
-    Private Sub TimerRA_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerRA.Tick
-        Me.TimerRA.Stop()
-        If ricautIndCom >= ricautComs.Length Then
-            visualizzaMsg(My.Resources.NessunModulo)
-            btnStopRicAut_Click(sender, e)
-            Return
-        End If
-        pBarRicercaAut.Value = ricautIndCom + 1
+    Private Function leggiCodice() As Integer()
         Dim risp() As Integer = {}
         Try
             mCom.Serial_Open(ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
@@ -905,6 +888,22 @@ Partial Public Class Procedura_guidata
             mCom.Serial_Close()
         Catch ex As Exception
         End Try
+        Return risp
+    End Function
+
+    ''' <summary>
+    ''' Tries one port a tick: the first that answers registers 0-1 (module code, firmware version) is
+    ''' the module's.
+    ''' </summary>
+    Private Sub TimerRA_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerRA.Tick
+        Me.TimerRA.Stop()
+        If ricautIndCom >= ricautComs.Length Then
+            visualizzaMsg(My.Resources.NessunModulo)
+            btnStopRicAut_Click(sender, e)
+            Return
+        End If
+        pBarRicercaAut.Value = ricautIndCom + 1
+        Dim risp() As Integer = leggiCodice()
         If risp.Length = 0 Then
             ricautIndCom += 1
             Me.TimerRA.Start()
