@@ -290,6 +290,142 @@ Partial Public Class Procedura_guidata
     Private Function getUnsignedLong(ByRef reply() As Integer, ByVal ind As Integer) As UInt64
         getUnsignedLong = reply(ind) * 65536L + reply(ind + 1)
     End Function
+
+    ''' <summary>
+    ''' Opens the port of the search fresh at 38400 8N2, slave 1, as receiveModbus does.
+    ''' </summary>
+    Private Sub apriTest()
+        If mCom.Serial_isOpen = True Then
+            mCom.Serial_Close()
+        End If
+        mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
+        Me.mRtu.Modbus_setSerial(Me.mCom)
+        mRtu.nRetry = 3
+        mRtu.Address = 1
+        mRtu.Timeout = 1000
+    End Sub
+
+    ''' <summary>
+    ''' The module does not answer: the test stops and the wizard goes back to the connection page.
+    ''' </summary>
+    Private Sub testErrore(ByVal ex As System.Exception)
+        Me.TimerTest.Stop()
+        Try
+            If mCom.Serial_isOpen = True Then mCom.Serial_Close()
+        Catch ex1 As Exception
+
+        End Try
+        Me.pBarTest.Value = 0
+        visualizzaMsgErrore(My.Resources.TestErr, ex)
+        txtStato.Text = My.Resources.StNonConnesso
+        vaiA(statoNonLetto)
+    End Sub
+
+    ''' <summary>
+    ''' n registers from ind, two octets a register, high byte first: "192.168.1.100" or
+    ''' "02:44:52:00:00:01".
+    ''' </summary>
+    Private Function ottetti(ByRef reply() As Integer, ByVal ind As Integer, ByVal n As Integer, ByVal sep As String, ByVal fmt As String) As String
+        Dim s(2 * n - 1) As String
+        For i As Integer = 0 To n - 1
+            s(2 * i) = (reply(ind + i) \ 256).ToString(fmt)
+            s(2 * i + 1) = (reply(ind + i) Mod 256).ToString(fmt)
+        Next
+        Return String.Join(sep, s)
+    End Function
+
+    ''' <summary>
+    ''' Reads the live block 200-238 once a second; bits are shown as 1/0.
+    ''' </summary>
+    Private Sub TimerTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTest.Tick
+        Try
+            Me.pBarTest.Value = 10
+            apriTest()
+            Dim risp() As Integer = mRtu.Read_Holding_Registers(200, 39)
+            mCom.Serial_Close()
+            If risp.Length = 0 Then
+                testErrore(Nothing)
+                Return
+            End If
+            Dim din() As TextBox = {txtTestDin1, txtTestDin2, txtTestDin3, txtTestDin4}
+            Dim cnt() As TextBox = {txtTestCnt1, txtTestCnt2, txtTestCnt3, txtTestCnt4}
+            Dim tot() As TextBox = {txtTestTot1, txtTestTot2, txtTestTot3, txtTestTot4}
+            For i As Integer = 0 To 3
+                din(i).Text = (risp(0) >> i) And 1
+                cnt(i).Text = getUnsignedLong(risp, 10 + 2 * i)
+                tot(i).Text = getUnsignedLong(risp, 20 + 2 * i)
+            Next
+            Me.txtTestOut1.Text = risp(1) And 1
+            Me.txtTestOut2.Text = (risp(1) >> 1) And 1
+            Me.txtTestAna1.Text = risp(2)
+            Me.txtTestAna2.Text = risp(3)
+            Me.txtTestAnaEng1.Text = getFloatSwp(risp, 4).ToString("0.00")
+            Me.txtTestAnaEng2.Text = getFloatSwp(risp, 6).ToString("0.00")
+            Me.txtFlagAin1OverScale.Text = risp(8) And 1
+            Me.txtFlagAin1UnderScale.Text = (risp(8) >> 1) And 1
+            Me.txtFlagAin2OverScale.Text = (risp(8) >> 2) And 1
+            Me.txtFlagAin2UnderScale.Text = (risp(8) >> 3) And 1
+            Me.txtFlagOutFail.Text = (risp(8) >> 4) And 1
+            Me.txtTestIP.Text = ottetti(risp, 30, 2, ".", "0")
+            Me.txtTestMask.Text = ottetti(risp, 32, 2, ".", "0")
+            Me.txtTestGat.Text = ottetti(risp, 34, 2, ".", "0")
+            Me.txtTestMAC.Text = ottetti(risp, 36, 3, ":", "X2")
+            Me.pBarTest.Value = 100
+        Catch ex As Exception
+            testErrore(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes count registers from addr with function 16, then closes the port; a failure stops
+    ''' the test.
+    ''' </summary>
+    Private Sub scriviTest(ByVal addr As Integer, ByVal count As Integer, ByVal risp() As Integer)
+        Try
+            apriTest()
+            If Me.mRtu.Write_Multiple_Register(addr, count, risp).Length = 0 Then
+                testErrore(Nothing)
+                Return
+            End If
+            mCom.Serial_Close()
+        Catch ex As Exception
+            testErrore(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads register 201 and writes it back with the output's bit (OUT1 bit0, OUT2 bit1) inverted.
+    ''' </summary>
+    Private Sub btnTestOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestOut1.Click, btnTestOut2.Click
+        Try
+            apriTest()
+            Dim risp() As Integer = mRtu.Read_Holding_Registers(201, 1)
+            mCom.Serial_Close()
+            If risp.Length = 0 Then
+                testErrore(Nothing)
+                Return
+            End If
+            scriviTest(201, 1, {risp(0) Xor If(sender Is btnTestOut1, 1, 2)})
+        Catch ex As Exception
+            testErrore(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Presets counter N (registers 210 + 2 * (N - 1), high word first) to numTestCntN;
+    ''' btnTestTot_Click does the same for totalizer N from register 220.
+    ''' </summary>
+    Private Sub btnTestCnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestCnt1.Click, btnTestCnt2.Click, btnTestCnt3.Click, btnTestCnt4.Click
+        Dim n As Integer = Array.IndexOf({btnTestCnt1, btnTestCnt2, btnTestCnt3, btnTestCnt4}, sender)
+        Dim v As Long = {numTestCnt1, numTestCnt2, numTestCnt3, numTestCnt4}(n).Value
+        scriviTest(210 + 2 * n, 2, {v \ 65536, v Mod 65536})
+    End Sub
+
+    Private Sub btnTestTot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestTot1.Click, btnTestTot2.Click, btnTestTot3.Click, btnTestTot4.Click
+        Dim n As Integer = Array.IndexOf({btnTestTot1, btnTestTot2, btnTestTot3, btnTestTot4}, sender)
+        Dim v As Long = {numTestTot1, numTestTot2, numTestTot3, numTestTot4}(n).Value
+        scriviTest(220 + 2 * n, 2, {v \ 65536, v Mod 65536})
+    End Sub
     ''' <summary>
     ''' Reads the same register blocks as sendModbus and loads them into the controls. It stops at
     ''' the first empty reply, leaving the controls already filled changed. A register value outside

@@ -233,5 +233,11 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property TestErr() As String
+            Get
+                Return ResourceManager.GetString("TestErr", Culture)
+            End Get
+        End Property
+
     End Module
 End Namespace
