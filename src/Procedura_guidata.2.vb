@@ -197,14 +197,7 @@ Partial Public Class Procedura_guidata
     Public Function sendModbusToBL(Optional ByVal sh As Boolean = True) As Boolean
         Dim errore As Exception = Nothing
         Try
-            If mCom.Serial_isOpen = True Then
-                mCom.Serial_Close()
-            End If
-            mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
-            Me.mRtu.Modbus_setSerial(Me.mCom)
-            mRtu.nRetry = 3
-            mRtu.Address = 1
-            mRtu.Timeout = 1000
+            apriPorta()
             ' The port stays open for the blocks TimerDwn sends.
             If Me.mRtu.Write_Single_Register(1000, 3).Length <> 0 Then Return True
         Catch ex As Exception
@@ -398,9 +391,9 @@ Partial Public Class Procedura_guidata
     End Function
 
     ''' <summary>
-    ''' Opens the port of the search fresh at 38400 8N2, slave 1, as receiveModbus does.
+    ''' Opens the module's port fresh at 38400 8N2, slave 1, as receiveModbus does.
     ''' </summary>
-    Private Sub apriTest()
+    Private Sub apriPorta()
         If mCom.Serial_isOpen = True Then
             mCom.Serial_Close()
         End If
@@ -446,7 +439,7 @@ Partial Public Class Procedura_guidata
     Private Sub TimerTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTest.Tick
         Try
             Me.pBarTest.Value = 10
-            apriTest()
+            apriPorta()
             Dim risp() As Integer = mRtu.Read_Holding_Registers(200, 39)
             mCom.Serial_Close()
             If risp.Length = 0 Then
@@ -488,7 +481,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub scriviTest(ByVal addr As Integer, ByVal count As Integer, ByVal risp() As Integer)
         Try
-            apriTest()
+            apriPorta()
             If Me.mRtu.Write_Multiple_Register(addr, count, risp).Length = 0 Then
                 testErrore(Nothing)
                 Return
@@ -504,7 +497,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub btnTestOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestOut1.Click, btnTestOut2.Click
         Try
-            apriTest()
+            apriPorta()
             Dim risp() As Integer = mRtu.Read_Holding_Registers(201, 1)
             mCom.Serial_Close()
             If risp.Length = 0 Then
