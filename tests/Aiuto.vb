@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -67,10 +65,31 @@ Module Aiuto
         Application.DoEvents()
     End Sub
 
-    ''' <summary>The INI file of the program, emptied; HOME points at a folder of the tests.</summary>
+    ''' <summary>
+    ''' Clicks a button that opens a file dialog and answers Mono's dialog with a file (Nothing:
+    ''' Cancel), again at each tick until it closes.
+    ''' </summary>
+    Public Sub PremiFile(ByVal f As Form, ByVal bottone As String, ByVal file As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If d.GetType.Name <> "DialogForm" OrElse Not d.Visible Then Continue For
+                                   Dim dialogo As Object = Campo(d, "owner")
+                                   If file Is Nothing Then
+                                       CType(Campo(dialogo, "cancelButton"), Button).PerformClick()
+                                   Else
+                                       CType(Campo(dialogo, "fileNameComboBox"), ComboBox).Text = file
+                                       CType(Campo(dialogo, "openSaveButton"), Button).PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Premi(f, bottone)
+        t.Dispose()
+    End Sub
+
+    ''' <summary>The INI file of the program in the user's personal folder, emptied.</summary>
     Public Function IniProgramma() As String
-        Dim casa As String = Path.Combine(Path.GetTempPath, "easyze-tests")
-        Environment.SetEnvironmentVariable("HOME", casa)
         Dim cartella As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Dratefen", "Easy_ZE")
         Directory.CreateDirectory(cartella)
         Dim ini As String = Path.Combine(cartella, "Easy_ZE.ini")

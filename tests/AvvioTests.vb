@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Globalization
-
 Public Class AvvioTests
     <Fact>
     Public Sub OkNellaSceltaLinguaSalvaLaLinguaEApreLaProceduraInItaliano()

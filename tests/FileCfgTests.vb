@@ -1,31 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Saving and loading the configuration file offline, answering Mono's file dialogs from a timer.
 ''' </summary>
 Public Class FileCfgTests
     Private ReadOnly testi As New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly)
-
-    ''' <summary>Clicks a button that opens a file dialog and answers it with a file (Nothing: Cancel).</summary>
-    Private Sub PremiFile(ByVal f As Form, ByVal bottone As String, ByVal file As String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If d.GetType.Name <> "DialogForm" Then Continue For
-                                   t.Stop()
-                                   Dim dialogo As Object = Campo(d, "owner")
-                                   If file Is Nothing Then
-                                       CType(Campo(dialogo, "cancelButton"), Button).PerformClick()
-                                   Else
-                                       CType(Campo(dialogo, "fileNameComboBox"), ComboBox).Text = file
-                                       CType(Campo(dialogo, "openSaveButton"), Button).PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Premi(f, bottone)
-        t.Dispose()
-    End Sub
 
     ''' <summary>The wizard offline; the load page when carica, otherwise the settings with the defaults.</summary>
     Private Function ApriOffline(ByVal carica As Boolean) As Form

@@ -30,17 +30,6 @@ Public Class FirmwareTests
         Return ScegliPorta(f, porta, bottone)
     End Function
 
-    ''' <summary>Picks the file in Mono's open dialog (Nothing: Cancel).</summary>
-    Private Sub ScegliFile(ByVal f As Form, ByVal nome As String)
-        AlDialogo("DialogForm", Sub(d)
-                                    Dim fd As Object = Campo(d, "owner")
-                                    If nome Is Nothing Then CType(Campo(fd, "cancelButton"), Button).PerformClick() : Return
-                                    CType(Campo(fd, "fileNameComboBox"), ComboBox).Text = nome
-                                    CType(Campo(fd, "openSaveButton"), Button).PerformClick()
-                                End Sub)
-        Premi(f, "btnSelectFWUpdate")
-    End Sub
-
     Private Function FileCasuale(ByVal lunghezza As Integer) As String
         Dim dati(lunghezza - 1) As Byte
         Call New Random().NextBytes(dati)
@@ -58,7 +47,7 @@ Public Class FirmwareTests
             Assert.Same(Campo(f, "TabPage6"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
             Assert.Equal("422", CType(Campo(f, "txtFwCode"), TextBox).Text)
             Assert.Equal("123", CType(Campo(f, "txtFWVersion"), TextBox).Text)
-            ScegliFile(f, nome)
+            PremiFile(f, "btnSelectFWUpdate", nome)
             Premi(f, "btnSendUpdateFw")
             Assert.True(Attendi(Function() Messaggi.Count > 0, 60))
             Assert.Equal(testi.GetString("FwOk"), Messaggi.Single)
@@ -77,7 +66,7 @@ Public Class FirmwareTests
         Dim porta As String = Modulo("start")
         Dim f As Form = PaginaFirmware(porta)
         Try
-            ScegliFile(f, FileCasuale(20000))
+            PremiFile(f, "btnSelectFWUpdate", FileCasuale(20000))
             Premi(f, "btnSendUpdateFw")
             Dim barra As ProgressBar = Campo(f, "barUpdate")
             Assert.True(Attendi(Function() barra.Value > 0))
@@ -104,7 +93,7 @@ Public Class FirmwareTests
     Public Sub UnBloccoFallitoFermaELoDice()
         Dim f As Form = PaginaFirmware(Modulo("start"))
         Try
-            ScegliFile(f, FileCasuale(20000))
+            PremiFile(f, "btnSelectFWUpdate", FileCasuale(20000))
             Premi(f, "btnSendUpdateFw")
             Assert.True(Attendi(Function() CType(Campo(f, "barUpdate"), ProgressBar).Value > 0))
             Modulo("stop-module")
@@ -124,7 +113,7 @@ Public Class FirmwareTests
         Try
             Assert.Same(Campo(f, "TabPage30"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
             ScegliPorta(f, porta)
-            ScegliFile(f, Nothing)
+            PremiFile(f, "btnSelectFWUpdate", Nothing)
             Premi(f, "btnSendUpdateFw")
             Assert.Equal(testi.GetString("FwNessunFile"), Messaggi.Single)
             Assert.False(Campo(f, "uploadFirmware"))

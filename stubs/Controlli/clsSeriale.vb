@@ -1,5 +1,4 @@
 ' Stand-in replacement of the maker's Controlli library (clsSeriale), written from its callers.
-Imports System.IO.Ports
 
 ''' <summary>Serial port for clsModbus, on System.IO.Ports.SerialPort.</summary>
 Public Class clsSeriale

@@ -3,9 +3,6 @@
 ' Modbus RTU slave 1 at 38400 8N2, functions 03, 06 and 16, with the registers of DESIGN.md
 ' "Module registers" in memory. A frame with a bad CRC gets no answer; an unknown register gets
 ' exception 02, an unknown function exception 01. On a pty, Mono's SerialPort.Open needs the modemlines.so shim (LD_PRELOAD).
-Imports System.IO
-Imports System.IO.Ports
-Imports System.Threading
 
 Module ModuleStandIn
     Const SLAVE As Integer = 1
