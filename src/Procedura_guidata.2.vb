@@ -21,14 +21,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Public Function sendModbus(ByRef pBar1 As ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
         Try
-            If mCom.Serial_isOpen = True Then
-                mCom.Serial_Close()
-            End If
-            mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
-            Me.mRtu.Modbus_setSerial(Me.mCom)
-            mRtu.nRetry = 3
-            mRtu.Address = 1
-            mRtu.Timeout = 1000
+            apriPorta()
             Dim risp() As Integer = {}, buff() As Byte = {}
             pBar1.Value = 10
             ReDim risp(6)
@@ -391,7 +384,7 @@ Partial Public Class Procedura_guidata
     End Function
 
     ''' <summary>
-    ''' Opens the module's port fresh at 38400 8N2, slave 1, as receiveModbus does.
+    ''' Opens the module's port fresh at 38400 8N2, slave 1.
     ''' </summary>
     Private Sub apriPorta()
         If mCom.Serial_isOpen = True Then
@@ -532,15 +525,7 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Function receiveModbus() As Boolean
         Try
-            If mCom.Serial_isOpen = True Then
-                mCom.Serial_Close()
-            End If
-
-            mCom.Serial_Open(Me.ricautComs(ricautIndCom), 38400, Ports.Parity.None, 8, Ports.StopBits.Two, 300, Ports.Handshake.None)
-            Me.mRtu.Modbus_setSerial(Me.mCom)
-            mRtu.nRetry = 3
-            mRtu.Address = 1
-            mRtu.Timeout = 1000
+            apriPorta()
             Dim risp() As Integer = {}
             Me.pBar2.Value = 10
             risp = mRtu.Read_Holding_Registers(122, 7)
