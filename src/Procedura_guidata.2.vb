@@ -432,13 +432,8 @@ Partial Public Class Procedura_guidata
     Private Sub TimerTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTest.Tick
         Try
             Me.pBarTest.Value = 10
-            apriPorta()
-            Dim risp() As Integer = mRtu.Read_Holding_Registers(200, 39)
-            mCom.Serial_Close()
-            If risp.Length = 0 Then
-                testErrore(Nothing)
-                Return
-            End If
+            Dim risp() As Integer = leggiTest(200, 39)
+            If risp.Length = 0 Then Return
             Dim din() As TextBox = {txtTestDin1, txtTestDin2, txtTestDin3, txtTestDin4}
             Dim cnt() As TextBox = {txtTestCnt1, txtTestCnt2, txtTestCnt3, txtTestCnt4}
             Dim tot() As TextBox = {txtTestTot1, txtTestTot2, txtTestTot3, txtTestTot4}
@@ -469,6 +464,23 @@ Partial Public Class Procedura_guidata
     End Sub
 
     ''' <summary>
+    ''' Reads count registers from addr, then closes the port; a failure stops the test and gives
+    ''' an empty array.
+    ''' </summary>
+    Private Function leggiTest(ByVal addr As Integer, ByVal count As Integer) As Integer()
+        Try
+            apriPorta()
+            Dim risp() As Integer = mRtu.Read_Holding_Registers(addr, count)
+            mCom.Serial_Close()
+            If risp.Length <> 0 Then Return risp
+            testErrore(Nothing)
+        Catch ex As Exception
+            testErrore(ex)
+        End Try
+        Return {}
+    End Function
+
+    ''' <summary>
     ''' Writes count registers from addr with function 16, then closes the port; a failure stops
     ''' the test.
     ''' </summary>
@@ -489,18 +501,8 @@ Partial Public Class Procedura_guidata
     ''' Reads register 201 and writes it back with the output's bit (OUT1 bit0, OUT2 bit1) inverted.
     ''' </summary>
     Private Sub btnTestOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestOut1.Click, btnTestOut2.Click
-        Try
-            apriPorta()
-            Dim risp() As Integer = mRtu.Read_Holding_Registers(201, 1)
-            mCom.Serial_Close()
-            If risp.Length = 0 Then
-                testErrore(Nothing)
-                Return
-            End If
-            scriviTest(201, 1, {risp(0) Xor If(sender Is btnTestOut1, 1, 2)})
-        Catch ex As Exception
-            testErrore(ex)
-        End Try
+        Dim risp() As Integer = leggiTest(201, 1)
+        If risp.Length <> 0 Then scriviTest(201, 1, {risp(0) Xor If(sender Is btnTestOut1, 1, 2)})
     End Sub
 
     ''' <summary>
@@ -792,6 +794,11 @@ Partial Public Class Procedura_guidata
     Const statoSuzFine As Integer = 6
     Const statoRicComAut As Integer = 7
     Const statoPidAuto As Integer = 8
+    Const statoSelModulo As Integer = 2
+    Const statoNuovaModifica As Integer = 4
+    Const statoCarica As Integer = 10
+    Const statoTest As Integer = 11
+    Const statoFirmware As Integer = 12
 
 
 #Region "chiave INI file"

@@ -78,12 +78,6 @@ Partial Public Class Procedura_guidata
     Const modoConfigurazione As Integer = 0
     Const modoTest As Integer = 1
 
-    Const statoSelModulo As Integer = 2
-    Const statoNuovaModifica As Integer = 4
-    Const statoCarica As Integer = 10
-    Const statoTest As Integer = 11
-    Const statoFirmware As Integer = 12
-
     Private Sub visualizzaMsg(ByVal s As String)
         MessageBox.Show(Me, s, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
