@@ -9,6 +9,8 @@ Module Aiuto
     ''' <summary>The answer given to the next Yes/No questions.</summary>
     Public Risposta As DialogResult = DialogResult.Yes
     Private WithEvents chiusore As Timer
+    ''' <summary>The program's own strings (My.Resources), in the current UI culture.</summary>
+    Public ReadOnly Testi As New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly)
 
     Private Sub chiusore_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles chiusore.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
@@ -87,6 +89,11 @@ Module Aiuto
         Premi(f, bottone)
         t.Dispose()
     End Sub
+
+    ''' <summary>The wizard's page on show.</summary>
+    Public Function Pagina(ByVal f As Form) As TabPage
+        Return CType(Campo(f, "Tab"), TabControl).SelectedTab
+    End Function
 
     ''' <summary>The INI file of the program in the user's personal folder, emptied.</summary>
     Public Function IniProgramma() As String

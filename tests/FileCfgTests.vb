@@ -2,8 +2,6 @@
 ''' Saving and loading the configuration file offline, answering Mono's file dialogs from a timer.
 ''' </summary>
 Public Class FileCfgTests
-    Private ReadOnly testi As New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly)
-
     ''' <summary>The wizard offline; the load page when carica, otherwise the settings with the defaults.</summary>
     Private Function ApriOffline(ByVal carica As Boolean) As Form
         Dim f As Form = ApriProcedura()
@@ -15,10 +13,6 @@ Public Class FileCfgTests
 
     Private Function Valori(ByVal f As Form) As Dictionary(Of String, Integer)
         Return CType(Chiama(f, "campiCfg"), Dictionary(Of String, Control)).ToDictionary(Function(c) c.Key, Function(c) CInt(Chiama(f, "valoreCfg", c.Value)))
-    End Function
-
-    Private Function Pagina(ByVal f As Form) As TabPage
-        Return CType(Campo(f, "Tab"), TabControl).SelectedTab
     End Function
 
     Private Function FileCfg(ByVal ParamArray righe() As String) As String
@@ -82,7 +76,7 @@ Public Class FileCfgTests
         Try
             PremiFile(f, "btnLoadFile", FileCfg("[CONFIGURATION]", "DHCP=2"))
             Attendi(Function() Messaggi.Count > 0, 5)
-            Assert.StartsWith(String.Format(testi.GetString("FileCfgErr"), "DHCP"), Messaggi.Single)
+            Assert.StartsWith(String.Format(Testi.GetString("FileCfgErr"), "DHCP"), Messaggi.Single)
             Assert.Same(Campo(f, "TabPage28"), Pagina(f))
         Finally
             Chiudi(f)

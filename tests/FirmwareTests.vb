@@ -1,6 +1,4 @@
 Public Class FirmwareTests
-    Private ReadOnly testi As New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly)
-
     ''' <summary>Runs azione on the dialog of the given type as soon as it shows.</summary>
     Private Sub AlDialogo(ByVal tipo As String, ByVal azione As Action(Of Form))
         Dim t As New Timer With {.Interval = 100}
@@ -44,13 +42,13 @@ Public Class FirmwareTests
         Modulo("stop")
         Dim f As Form = PaginaFirmware(Modulo("start", immagine))
         Try
-            Assert.Same(Campo(f, "TabPage6"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
+            Assert.Same(Campo(f, "TabPage6"), Pagina(f))
             Assert.Equal("422", CType(Campo(f, "txtFwCode"), TextBox).Text)
             Assert.Equal("123", CType(Campo(f, "txtFWVersion"), TextBox).Text)
             PremiFile(f, "btnSelectFWUpdate", nome)
             Premi(f, "btnSendUpdateFw")
             Assert.True(Attendi(Function() Messaggi.Count > 0, 60))
-            Assert.Equal(testi.GetString("FwOk"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("FwOk"), Messaggi.Single)
             Dim dati() As Byte = File.ReadAllBytes(nome), scritti() As Byte = File.ReadAllBytes(immagine)
             Assert.Equal(dati, scritti.Take(dati.Length))
             Assert.All(scritti.Skip(dati.Length), Sub(b) Assert.Equal(0, b))
@@ -73,7 +71,7 @@ Public Class FirmwareTests
             Premi(f, "stopUpdate")
             Dim fermata As Integer = barra.Value
             Attendi(Function() False, 1)
-            Assert.Equal(testi.GetString("FwFermato"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("FwFermato"), Messaggi.Single)
             Assert.Equal(fermata, barra.Value)
             Assert.True(fermata < barra.Maximum)
             Assert.False(Campo(f, "uploadFirmware"))
@@ -98,7 +96,7 @@ Public Class FirmwareTests
             Assert.True(Attendi(Function() CType(Campo(f, "barUpdate"), ProgressBar).Value > 0))
             Modulo("stop-module")
             Assert.True(Attendi(Function() Messaggi.Count > 0))
-            Assert.Equal(testi.GetString("FwErr"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("FwErr"), Messaggi.Single)
             Assert.False(Campo(f, "uploadFirmware"))
         Finally
             Chiudi(f)
@@ -111,11 +109,11 @@ Public Class FirmwareTests
         Dim porta As String = Modulo("start")
         Dim f As Form = PaginaFirmware(porta, "btnCancel")
         Try
-            Assert.Same(Campo(f, "TabPage30"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
+            Assert.Same(Campo(f, "TabPage30"), Pagina(f))
             ScegliPorta(f, porta)
             PremiFile(f, "btnSelectFWUpdate", Nothing)
             Premi(f, "btnSendUpdateFw")
-            Assert.Equal(testi.GetString("FwNessunFile"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("FwNessunFile"), Messaggi.Single)
             Assert.False(Campo(f, "uploadFirmware"))
         Finally
             Chiudi(f)

@@ -1,14 +1,6 @@
 Public Class LetturaInvioTests
     Private porta As String
 
-    Private Function Testo(ByVal nome As String) As String
-        Return New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly).GetString(nome)
-    End Function
-
-    Private Function Pagina(ByVal f As Form) As TabPage
-        Return CType(Campo(f, "Tab"), TabControl).SelectedTab
-    End Function
-
     ''' <summary>Index of a combo box or value of a numeric field.</summary>
     Private Function Valore(ByVal f As Form, ByVal nome As String) As Integer
         Dim c As Object = Campo(f, nome)
@@ -34,7 +26,7 @@ Public Class LetturaInvioTests
         Dim f As Form = Apri()
         Try
             Premi(f, "btnLoadStrum")
-            Assert.Equal(Testo("ReadOk"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("ReadOk"), Messaggi.Single)
             Assert.Same(Campo(f, "TabPage29"), Pagina(f))
             Assert.Equal({192, 168, 1, 100, 3, 0, 1, 505, 3, 1, 4000, 20000, 1000}, {"numIP1", "numIP2", "numIP3", "numIP4", "cmb485baud1", "cmb485parity1", "cmb485stopBits1", "numTCPport4", "numTCPaddr3", "cmbAna2Tipo", "numAna2scalaInizio", "numAna2scalaFine", "num485tmo2"}.Select(Function(n) Valore(f, n)))
         Finally
@@ -71,7 +63,7 @@ Public Class LetturaInvioTests
             Assert.Same(Campo(f, "TabPage26"), Pagina(f))
             Messaggi.Clear()
             Premi(f, "Btn_InviaCfg")
-            Assert.Equal(Testo("SendOk"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("SendOk"), Messaggi.Single)
             Chiudi(f)
             f = Apri()
             Premi(f, "btnLoadStrum")
@@ -98,7 +90,7 @@ Public Class LetturaInvioTests
             Modulo("stop-module")
             Dim barra As ProgressBar = Campo(f, "pBar1"), prima As Integer = barra.Value
             Premi(f, "btnSendStrum")
-            Assert.Equal(Testo("SendErr"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("SendErr"), Messaggi.Single)
             Assert.Same(Campo(f, "TabPage29"), Pagina(f))
             ' The send page's bar stays still while sending from the loaded page.
             Assert.Equal(prima, barra.Value)
@@ -114,9 +106,9 @@ Public Class LetturaInvioTests
         Try
             Modulo("stop-module")
             Premi(f, "btnLoadStrum")
-            Assert.Equal(Testo("ReadErr"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("ReadErr"), Messaggi.Single)
             Assert.Same(Campo(f, "TabPage30"), Pagina(f))
-            Assert.Equal(Testo("StNonConnesso"), CType(Campo(f, "txtStato"), TextBox).Text)
+            Assert.Equal(Testi.GetString("StNonConnesso"), CType(Campo(f, "txtStato"), TextBox).Text)
         Finally
             Chiudi(f)
             Modulo("start")

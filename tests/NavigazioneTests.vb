@@ -1,8 +1,4 @@
 Public Class NavigazioneTests
-    Private Function Pagina(ByVal f As Form) As String
-        Return CType(Campo(f, "Tab"), TabControl).SelectedTab.Name
-    End Function
-
     Private Function Pagine(ByVal f As Form) As Integer
         Return CType(Campo(f, "Tab"), TabControl).TabCount
     End Function
@@ -11,27 +7,27 @@ Public Class NavigazioneTests
     Public Sub OfflineNuovaConfigurazioneAvantiEIndietroSullePagine()
         Dim f As Form = ApriProcedura()
         Try
-            Assert.Equal("TabPage35", Pagina(f))
+            Assert.Equal("TabPage35", Pagina(f).Name)
             Assert.Equal(1, Pagine(f))
             Premi(f, "btnStartConfigurazione")
-            Assert.Equal("DratefenTabPage4", Pagina(f))
+            Assert.Equal("DratefenTabPage4", Pagina(f).Name)
             Premi(f, "btnSelZE4DI2AI2DO")
-            Assert.Equal("TabPage30", Pagina(f))
+            Assert.Equal("TabPage30", Pagina(f).Name)
             Premi(f, "btnOffline")
-            Assert.Equal("TabPage27", Pagina(f))
+            Assert.Equal("TabPage27", Pagina(f).Name)
             Assert.False(CType(Campo(f, "btnLoadStrum"), Button).Enabled)
             Premi(f, "btnNuovaCfg")
             Dim viste As New List(Of String)
             For i As Integer = 1 To 6
-                viste.Add(Pagina(f))
+                viste.Add(Pagina(f).Name)
                 Premi(f, "btnAvanti")
             Next
             Assert.Equal({"TabPage2", "TabPage3", "TabPage4", "DratefenTabPage1", "DratefenTabPage2", "DratefenTabPage3"}, viste)
-            Assert.Equal("TabPage26", Pagina(f))
+            Assert.Equal("TabPage26", Pagina(f).Name)
             Premi(f, "btnIndietro")
-            Assert.Equal("DratefenTabPage3", Pagina(f))
+            Assert.Equal("DratefenTabPage3", Pagina(f).Name)
             Premi(f, "ButtonHome")
-            Assert.Equal("TabPage35", Pagina(f))
+            Assert.Equal("TabPage35", Pagina(f).Name)
         Finally
             Chiudi(f)
         End Try
@@ -45,11 +41,11 @@ Public Class NavigazioneTests
             Premi(f, "btnSelZ4DI2AI2DO")
             Premi(f, "btnOffline")
             Premi(f, "btnNuovaCfg")
-            Assert.Equal("TabPage4", Pagina(f))
+            Assert.Equal("TabPage4", Pagina(f).Name)
             Assert.Equal(4, Pagine(f))
             Premi(f, "btnIndietro")
             Premi(f, "btnModCfg")
-            Assert.Equal("TabPage28", Pagina(f))
+            Assert.Equal("TabPage28", Pagina(f).Name)
         Finally
             Chiudi(f)
         End Try
@@ -74,8 +70,7 @@ Public Class NavigazioneTests
         Try
             Premi(f, "btnHelp")
             Attendi(Function() Messaggi.Count > 0, 5)
-            Dim risorse As New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly)
-            Assert.Equal(risorse.GetString("Aiuto0", New Globalization.CultureInfo("it")), Messaggi.Single)
+            Assert.Equal(Testi.GetString("Aiuto0", New Globalization.CultureInfo("it")), Messaggi.Single)
             Risposta = DialogResult.No
             CType(Campo(f, "ExitToolStripMenuItem"), ToolStripMenuItem).PerformClick()
             Attendi(Function() Messaggi.Count > 1, 5)

@@ -1,6 +1,4 @@
 Public Class ProvaTests
-    Private ReadOnly testi As New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly)
-
     ''' <summary>Test mode through module page and search on the given port; waits for the first read of the live block.</summary>
     Private Function AvviaProva(ByVal porta As String) As Form
         Dim f As Form = ApriProcedura()
@@ -22,7 +20,7 @@ Public Class ProvaTests
         Modulo("stop-module")
         Dim f As Form = AvviaProva(Modulo("start"))
         Try
-            Assert.Same(Campo(f, "TabPage33"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
+            Assert.Same(Campo(f, "TabPage33"), Pagina(f))
             Assert.Equal("192.168.1.100", Testo(f, "txtTestIP"))
             Assert.Equal("255.255.255.0", Testo(f, "txtTestMask"))
             Assert.Equal("02:44:52:00:00:01", Testo(f, "txtTestMAC"))
@@ -62,10 +60,10 @@ Public Class ProvaTests
         Try
             Modulo("stop-module")
             Assert.True(Attendi(Function() Messaggi.Count > 0, 15))
-            Assert.Equal(testi.GetString("TestErr"), Messaggi.Single)
+            Assert.Equal(Testi.GetString("TestErr"), Messaggi.Single)
             Assert.False(CType(Campo(f, "TimerTest"), Timer).Enabled)
-            Assert.Equal(testi.GetString("StNonConnesso"), Testo(f, "txtStato"))
-            Assert.Same(Campo(f, "TabPage30"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
+            Assert.Equal(Testi.GetString("StNonConnesso"), Testo(f, "txtStato"))
+            Assert.Same(Campo(f, "TabPage30"), Pagina(f))
         Finally
             Chiudi(f)
             Modulo("start")

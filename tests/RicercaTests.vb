@@ -5,7 +5,7 @@ Public Class RicercaTests
         Dim f As Form = ApriProcedura()
         Try
             Connetti(f)
-            Assert.Same(Campo(f, "TabPage27"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
+            Assert.Same(Campo(f, "TabPage27"), Pagina(f))
             Assert.Contains(porta, CType(Campo(f, "txtStato"), TextBox).Text)
             Assert.Equal(123, Campo(f, "fw"))
         Finally
@@ -20,8 +20,8 @@ Public Class RicercaTests
         Dim f As Form = ApriProcedura()
         Try
             Connetti(f)
-            Assert.Equal(New Resources.ResourceManager("Easy_ZE_4DI2AI2DO.Resources", GetType(Procedura_guidata).Assembly).GetString("NessunModulo"), Messaggi.Single)
-            Assert.Same(Campo(f, "TabPage30"), CType(Campo(f, "Tab"), TabControl).SelectedTab)
+            Assert.Equal(Testi.GetString("NessunModulo"), Messaggi.Single)
+            Assert.Same(Campo(f, "TabPage30"), Pagina(f))
         Finally
             Chiudi(f)
             Modulo("start")
