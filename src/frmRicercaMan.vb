@@ -7,8 +7,7 @@ Public Class frmRicercaMan
         ' Add any initialization after the InitializeComponent() call.
         cmbCom.Items.Clear()
         cmbCom.Items.AddRange(s.Get_Serial)
-        ' Throws ArgumentOutOfRangeException when Get_Serial returns no ports.
-        cmbCom.SelectedIndex = 0
+        If cmbCom.Items.Count > 0 Then cmbCom.SelectedIndex = 0
         Me.StartPosition = FormStartPosition.Manual
         ' pos is the owner's top-left and size its width and height; e.g. pos 100,100, size
         ' 800,600 and a 400x300 form give 300,250.

@@ -1,4 +1,9 @@
 Public Class FirmwareTests
+    ' A mount namespace of this thread alone, where a tmpfs on /dev hides every serial port.
+    Private Declare Function unshare Lib "libc" (ByVal flags As Integer) As Integer
+    Private Declare Function mount Lib "libc" (ByVal origine As String, ByVal cartella As String, ByVal tipo As String, ByVal flags As Long, ByVal dati As IntPtr) As Integer
+    Private Declare Function umount2 Lib "libc" (ByVal cartella As String, ByVal flags As Integer) As Integer
+
     ''' <summary>Runs azione on the dialog of the given type as soon as it shows.</summary>
     Private Sub AlDialogo(ByVal tipo As String, ByVal azione As Action(Of Form))
         Dim t As New Timer With {.Interval = 100}
@@ -101,6 +106,25 @@ Public Class FirmwareTests
         Finally
             Chiudi(f)
             Modulo("start")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SenzaPorteSerialiIlDialogoSiApreVuoto()
+        Assert.Equal(0, unshare(&H20000)) ' CLONE_NEWNS
+        Assert.Equal(0, mount("none", "/", "", &H44000, IntPtr.Zero)) ' MS_REC Or MS_PRIVATE
+        Assert.Equal(0, mount("none", "/dev", "tmpfs", 0, IntPtr.Zero))
+        Dim f As Form
+        Try
+            f = PaginaFirmware(Nothing)
+        Finally
+            umount2("/dev", 2) ' MNT_DETACH
+        End Try
+        Try
+            Assert.Same(Campo(f, "TabPage6"), Pagina(f))
+            Assert.Equal("", CType(Campo(f, "txtFwCode"), TextBox).Text)
+        Finally
+            Chiudi(f)
         End Try
     End Sub
 
