@@ -1075,10 +1075,10 @@ Partial Public Class Procedura_guidata
     End Function
 
     Private Sub checkVersione()
-        Dim ret As Version = Nothing, uri As String = ""
+        Dim ret As Version = Nothing, uri As String = "", xmlTR As XmlTextReader = Nothing
         Try
             Dim pth As String = INI_LEGGI(Me.inifile, sezGenerale, keyUpdate, "")
-            Dim xmlTR As XmlTextReader = New XmlTextReader(pth)
+            xmlTR = New XmlTextReader(pth)
             ' A feed containing a DTD raises XmlException, which ends up in the error message of
             ' the Catch below.
             xmlTR.DtdProcessing = DtdProcessing.Prohibit
@@ -1114,6 +1114,8 @@ Partial Public Class Procedura_guidata
             End If
         Catch ex As Exception
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+        Finally
+            If xmlTR IsNot Nothing Then xmlTR.Close()
         End Try
     End Sub
 End Class
