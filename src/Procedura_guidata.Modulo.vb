@@ -959,7 +959,7 @@ Partial Public Class Procedura_guidata
 
 #End Region
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CartellaLavoroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         wkdir = INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
 
@@ -1052,13 +1052,13 @@ Partial Public Class Procedura_guidata
     End Sub
     ''' <summary>
     ''' Both timers are stopped before the state is reset, so no tick can move the wizard after it
-    ''' returns to state 0.
+    ''' returns to the start page.
     ''' </summary>
     Private Sub ButtonHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         Me.TimerRA.Stop()
         Me.TimerTest.Stop()
 
-        stato = 0
+        stato = statoInizio
         txtStato.Text = My.Resources.StNonConnesso
         btnAvanti.Enabled = False
         btnIndietro.Enabled = False
