@@ -29,8 +29,6 @@ Public Class IniFile
 
             Next index
 
-            ' When no header matched, index already equals content.Length, so this loop does not
-            ' run.
             For index = index + 1 To content.Length - 1 Step 1
                 If sectionfound Then
                     Dim line As String = content(index).Trim
@@ -67,7 +65,6 @@ Public Class IniFile
             Dim sectionfound As Boolean = False
             For index = 0 To content.Length - 1
                 Dim line As String = content(index).Trim
-                Dim commentindex As Integer = line.IndexOf(";")
 
                 If line.StartsWith("[") Then
                     Dim readsection As String = getSezione(line)
@@ -115,7 +112,6 @@ Public Class IniFile
             Dim sectionfound As Boolean = False
             For index = 0 To content.Length - 1
                 Dim line As String = content(index).Trim
-                Dim commentindex As Integer = line.IndexOf(";")
 
                 If line.StartsWith("[") Then
                     Dim readsection As String = getSezione(line)
@@ -138,17 +134,15 @@ Public Class IniFile
                             content(i) = content(i - 1)
                         Next
 
-                        Dim temp As String = KeyName & "=" & TheValue
-                        content(index) = temp
+                        content(index) = KeyName & "=" & TheValue
                         File.WriteAllLines(INIPath, content)
                         Exit Sub
                     ElseIf line.IndexOf("=") <> -1 Then
                         Dim key As String = getKey(line)
                         If key = KeyName Then
-                            Dim temp As String = KeyName & "=" & TheValue
                             ' The whole line is rewritten, so original spacing and any trailing
                             ' text are lost.
-                            content(index) = temp
+                            content(index) = KeyName & "=" & TheValue
                             File.WriteAllLines(INIPath, content)
                             Exit Sub
                         End If
@@ -161,7 +155,6 @@ Public Class IniFile
                 ReDim Preserve content(content.Length)
                 content(content.Length - 1) = KeyName & "=" & TheValue
             Else
-                ' Grows by two for the new header and key line.
                 ReDim Preserve content(content.Length + 1)
                 content(content.Length - 2) = "[" & SectionName & "]"
                 content(content.Length - 1) = KeyName & "=" & TheValue
@@ -228,7 +221,6 @@ Public Class IniFile
     ''' <param name="pstrSezione">sezione all'interno della quale leggere</param>
     ''' <returns>un array di chiavi del INI</returns>
     Public Shared Function INI_LEGGI(ByVal pstrFile As String, ByVal pstrSezione As String) As String()
-        Dim succ() As String = {}
         Return INIRead(pstrFile, pstrSezione)
     End Function
 
