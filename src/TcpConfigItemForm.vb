@@ -24,8 +24,7 @@ Public Class TcpConfigItemForm
 
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
 
-        ' Centres the dialog on the rectangle given by pos and size; / yields a Double, rounded on
-        ' assignment. Example: pos.X 100, size.X 800, Width 400 gives 300.
+        ' Centres the dialog on the rectangle given by pos and size.
         Dim x As Integer = pos.X + (size.X - Me.Width) / 2
         Dim y As Integer = pos.Y + (size.Y - Me.Height) / 2
 
@@ -37,7 +36,6 @@ Public Class TcpConfigItemForm
         cfg = rcfg
         cfgdim = rcfgdim
 
-        ' Clone makes a shallow copy of the list; risorse stays shared with the caller.
         moduli = mods.Clone
         risorse = ris
 
@@ -74,7 +72,7 @@ Public Class TcpConfigItemForm
     End Sub
 
     '//////////////////////////////////////////////////////////////////////////////////////////////
-    Private Sub frmINOUT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TcpConfigItemForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     '//////////////////////////////////////////////////////////////////////////////////////////////
@@ -294,14 +292,12 @@ Public Class TcpConfigItemForm
     Private Function findNextAddrFree() As Integer
         If cfgdim > 0 Then
             Dim c As clsTCPitem
-            Dim n As Integer
 
             ' The candidate comes only from the last entry in cfg and is returned 1-based for the
             ' spin box. Example: last entry at 10 with type 3 gives 10 + 1 + 2 = 13. With no
             ' entries it returns 1.
             c = cfg(cfgdim - 1)
-            n = c.tcp_reg_addr + 1 + nregFromDataType(c.rs485_data_type) \ 2
-            Return n
+            Return c.tcp_reg_addr + 1 + nregFromDataType(c.rs485_data_type) \ 2
         Else
             Return 1
         End If
