@@ -10,42 +10,18 @@ Imports System.Drawing.Text
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Each of these is an instance field, and none is Shared, so every open Procedura_guidata form
-    ''' keeps its own copy.
-    ''' </summary>
     Private cult As String             'varibili globali
     Private mode As Integer
-    ''' <summary>
-    ''' Being Public, it can be read and replaced from outside the form. It starts as Nothing until
-    ''' assigned.
-    ''' </summary>
     Public inifile As String
     Dim ricautComs() As String
-    ''' <summary>
-    ''' This starts at 0, which is the first index of ricautComs once that array exists.
-    ''' </summary>
     Dim ricautIndCom As Integer
     'inizializzazione variabili per il file .ini
 
-    ''' <summary>
-    ''' Integer fields start at 0, so fw, stato, mode and moduloTipo read 0 before any value is
-    ''' stored.
-    ''' </summary>
     Dim fw As Integer
 
     Dim uploadFirmware As Boolean
     Dim testMode As Boolean 'aggiunto per test in serie su macchina
-    ''' <summary>
-    ''' Declared with empty parentheses, this array is Nothing until one is assigned. Reading Length
-    ''' or an element before that throws NullReferenceException.
-    ''' </summary>
     Dim firmwareUpdate() As Byte
-    ''' <summary>
-    ''' This starts at 0, the first element of firmwareUpdate. Once it equals firmwareUpdate.Length
-    ''' it points past the end, and indexing there throws IndexOutOfRangeException; for a 1024-byte
-    ''' array the last valid index is 1023.
-    ''' </summary>
     Dim firmwareUpdateIndex As Integer
     Dim moduloTipo As Integer
 

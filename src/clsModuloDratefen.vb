@@ -1,6 +1,3 @@
-''' <summary>
-''' Plain public fields; nothing here validates values or links names to ids.
-''' </summary>
 Public Class clsModuloDratefen
     Public rs485_device_id_name As String
     Public rs485_resource_id_name As String

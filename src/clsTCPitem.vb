@@ -12,9 +12,6 @@ Public Class clsTCPitem
     Public fdata(15) As Byte
 
 
-    ''' <summary>
-    ''' With f Nothing every field keeps its default: 0, Nothing, and 16 zero bytes in fdata.
-    ''' </summary>
     Public Sub New(ByRef f As Easy_ZE_4DI2AI2DO.TcpConfigItemForm)
 
         If Not f Is Nothing Then

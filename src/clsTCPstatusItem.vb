@@ -1,6 +1,3 @@
-''' <summary>
-''' Plain holder; tcpVal keeps the value as text rather than a number.
-''' </summary>
 Public Class clsTCPstatusItem
     Public nome As String
     Public tcp_reg_addr As Integer

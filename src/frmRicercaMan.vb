@@ -9,8 +9,7 @@ Public Class frmRicercaMan
         cmbCom.Items.AddRange(s.Get_Serial)
         If cmbCom.Items.Count > 0 Then cmbCom.SelectedIndex = 0
         Me.StartPosition = FormStartPosition.Manual
-        ' pos is the owner's top-left and size its width and height; e.g. pos 100,100, size
-        ' 800,600 and a 400x300 form give 300,250.
+        ' pos is the owner's top-left and size its width and height.
         Dim x As Integer = pos.X + (size.X - Me.Width) / 2
         Dim y As Integer = pos.Y + (size.Y - Me.Height) / 2
         Me.Location = New Point(x, y)
