@@ -1,7 +1,7 @@
 ' Plain stand-in of the I/O module (a device), for trying and testing the configurator.
 ' Usage: mono ModuleStandIn.exe <pty path> <firmware output file>
-' Modbus RTU slave 1 at 38400 8N2, functions 03, 06 and 16, with the registers of DESIGN.md
-' "Module registers" in memory. A frame with a bad CRC gets no answer; an unknown register gets
+' Modbus RTU slave 1 at 38400 8N2, functions 03, 06 and 16, with the module's registers in
+' memory. A frame with a bad CRC gets no answer; an unknown register gets
 ' exception 02, an unknown function exception 01. On a pty, Mono's SerialPort.Open needs the modemlines.so shim (LD_PRELOAD).
 
 Module ModuleStandIn
